@@ -35,7 +35,7 @@ Public Class MainForm
             QuitterToolStripMenuItem.Text = "Quit"
             PoliceToolStripMenuItem.Text = "Font"
             AutreToolStripMenuItem1.Text = "Other"
-            ActiverStatutToolStripMenuItem.Text = "Activate statut"
+            ActiverStatutToolStripMenuItem.Text = "Activate status"
             AProposToolStripMenuItem.Text = "About"
             AideToolStripMenuItem.Text = "Help"
             FaireUnDonToolStripMenuItem.Text = "Make a donation"
@@ -162,10 +162,11 @@ Public Class MainForm
                 TabControl1.SelectedIndex = 4
             End If
             ActiverStatutToolStripMenuItem.CheckState = myActiverStatut
-            ' The timer starts enabled from the designer, so only the unchecked state needs to act
-            ' here.
+            ' The timer follows the saved state, as the Load menu may find it turned off.
             If myActiverStatut = 0 Then
                 StatusTimer.Enabled = False
+            Else
+                StatusTimer.Enabled = True
             End If
             ' The font comes first, as in MainForm_Load, since the style and size handlers read
             ' ToolStripComboBox1.
