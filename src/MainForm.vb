@@ -66,8 +66,10 @@ Public Class MainForm
                 ' The line order here is the file format and must match the ReadLine order in
                 ' LoadPrefs: X, Y, tab index, status check state, font, style, size. Example file,
                 ' one value per line: 120, 80, 2, 1, Verdana, Italic, 14.
-                prefsWriter.WriteLine(Location.X.ToString)
-                prefsWriter.WriteLine(Location.Y.ToString)
+                ' A minimized window's Location lies off screen, so its normal place is saved.
+                Dim myPoint As Point = If(WindowState = FormWindowState.Minimized, RestoreBounds.Location, Location)
+                prefsWriter.WriteLine(myPoint.X.ToString)
+                prefsWriter.WriteLine(myPoint.Y.ToString)
                 ' Exactly one line must be written for the tab index. Without it, LoadPrefs reads
                 ' every later line into the wrong field. Only indexes 0 to 4 write one.
                 If TabControl1.SelectedIndex = 0 Then
@@ -319,6 +321,8 @@ Public Class MainForm
         ' The size is taken from RichTextBox1 and converted to a whole number, so all five boxes
         ' get RichTextBox1's size. For example, 12.0 gives "12" and then 12.
         Dim myFontSize As Integer = RichTextBox1.Font.Size.ToString
+        ' The fonts below are built without a style, so RichTextBox1's style is put back after them.
+        Dim myFontStyle As FontStyle = RichTextBox1.Font.Style
         ' Arial
         If ToolStripComboBox1.SelectedItem.ToString = "Arial" Then
             RichTextBox1.Font = New System.Drawing.Font(myFont, myFontSize)
@@ -407,6 +411,11 @@ Public Class MainForm
             RichTextBox4.Font = New System.Drawing.Font(myFont, myFontSize)
             RichTextBox5.Font = New System.Drawing.Font(myFont, myFontSize)
         End If
+        RichTextBox1.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox2.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox3.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox4.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox5.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
     End Sub
 
     ''' <summary>
@@ -461,6 +470,8 @@ Public Class MainForm
         ' The selected text is converted to Integer by implicit conversion. The list only holds
         ' whole sizes from 8 to 26.
         Dim myFontSize As Integer = ToolStripComboBox3.SelectedItem.ToString
+        ' As in the font handler, RichTextBox1's style is put back after the branches.
+        Dim myFontStyle As FontStyle = RichTextBox1.Font.Style
         ' Each size in the designer list has its own branch, so a size added to the list needs one
         ' here too.
         If ToolStripComboBox3.SelectedItem.ToString = "8" Then
@@ -547,5 +558,10 @@ Public Class MainForm
             RichTextBox4.Font = New System.Drawing.Font(myFont, myFontSize)
             RichTextBox5.Font = New System.Drawing.Font(myFont, myFontSize)
         End If
+        RichTextBox1.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox2.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox3.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox4.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
+        RichTextBox5.Font = New System.Drawing.Font(myFont, myFontSize, myFontStyle)
     End Sub
 End Class

@@ -138,6 +138,7 @@ Public Class MainFormTests
         form.ToolStripComboBox3.SelectedItem = "26"
         For Each box In {form.RichTextBox1, form.RichTextBox2, form.RichTextBox3, form.RichTextBox4, form.RichTextBox5}
             Assert.Equal(26.0!, box.Font.Size)
+            Assert.Equal(FontStyle.Bold, box.Font.Style)
         Next
     End Sub
 
