@@ -2,7 +2,7 @@
 Partial Class OtherForm
     Inherits System.Windows.Forms.Form
 
-    'Form remplace la méthode Dispose add sa propre liste de composants.
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
