@@ -133,7 +133,7 @@ Public Class MainForm
         End If
         Dim myLocationX As String
         Dim myLocationY As String
-        Dim myLocation As String
+        Dim myTabIndex As String
         Dim myActiverStatut As String
         Dim myFont As String
         Dim myFontStyle As String
@@ -142,7 +142,7 @@ Public Class MainForm
         Using prefsReader As New StreamReader(prefs)
             myLocationX = prefsReader.ReadLine
             myLocationY = prefsReader.ReadLine()
-            myLocation = prefsReader.ReadLine()
+            myTabIndex = prefsReader.ReadLine()
             myActiverStatut = prefsReader.ReadLine
             myFont = prefsReader.ReadLine
             myFontStyle = prefsReader.ReadLine
@@ -152,15 +152,15 @@ Public Class MainForm
             Location = myPoint
             ' The stored index is a string compared with numbers. A value outside 0 to 4 leaves
             ' the current tab selected.
-            If myLocation = 0 Then
+            If myTabIndex = 0 Then
                 TabControl1.SelectedIndex = 0
-            ElseIf myLocation = 1 Then
+            ElseIf myTabIndex = 1 Then
                 TabControl1.SelectedIndex = 1
-            ElseIf myLocation = 2 Then
+            ElseIf myTabIndex = 2 Then
                 TabControl1.SelectedIndex = 2
-            ElseIf myLocation = 3 Then
+            ElseIf myTabIndex = 3 Then
                 TabControl1.SelectedIndex = 3
-            ElseIf myLocation = 4 Then
+            ElseIf myTabIndex = 4 Then
                 TabControl1.SelectedIndex = 4
             End If
             ActiverStatutToolStripMenuItem.CheckState = myActiverStatut
