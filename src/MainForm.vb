@@ -148,8 +148,7 @@ Public Class MainForm
             myFontStyle = prefsReader.ReadLine
             myFontSize = prefsReader.ReadLine
             ' The coordinates are read as strings and converted to integers implicitly.
-            Dim myPoint As New Point(myLocationX, myLocationY)
-            Location = myPoint
+            Location = New Point(myLocationX, myLocationY)
             ' The stored index is a string compared with numbers. A value outside 0 to 4 leaves
             ' the current tab selected.
             If myTabIndex = 0 Then
@@ -207,29 +206,29 @@ Public Class MainForm
         If TabControl1.SelectedIndex = 0 Then
             ' Only the selected tab is counted. After a tab switch the labels show the old tab
             ' until the next tick, at most two seconds later (Interval is 2000 ms).
-            ToolStripStatusLabelNumberLineCount.Text = (RichTextBox1.Lines).Count
+            ToolStripStatusLabelNumberLineCount.Text = RichTextBox1.Lines.Count
             ' Counts every character, line breaks included. RichTextBox stores a break as one
             ' character, so "ab", a break, then "c" gives 2 lines and 4 characters.
             ToolStripStatusLabelNumberCharactersCount.Text = RichTextBox1.Text.Count
         End If
         ' onglet 2 (RichTextBox2)
         If TabControl1.SelectedIndex = 1 Then
-            ToolStripStatusLabelNumberLineCount.Text = (RichTextBox2.Lines).Count
+            ToolStripStatusLabelNumberLineCount.Text = RichTextBox2.Lines.Count
             ToolStripStatusLabelNumberCharactersCount.Text = RichTextBox2.Text.Count
         End If
         ' onglet 3 (RichTextBox3)
         If TabControl1.SelectedIndex = 2 Then
-            ToolStripStatusLabelNumberLineCount.Text = (RichTextBox3.Lines).Count
+            ToolStripStatusLabelNumberLineCount.Text = RichTextBox3.Lines.Count
             ToolStripStatusLabelNumberCharactersCount.Text = RichTextBox3.Text.Count
         End If
         ' onglet 4 (RichTextBox4)
         If TabControl1.SelectedIndex = 3 Then
-            ToolStripStatusLabelNumberLineCount.Text = (RichTextBox4.Lines).Count
+            ToolStripStatusLabelNumberLineCount.Text = RichTextBox4.Lines.Count
             ToolStripStatusLabelNumberCharactersCount.Text = RichTextBox4.Text.Count
         End If
         ' onglet 5 (RichTextBox5)
         If TabControl1.SelectedIndex = 4 Then
-            ToolStripStatusLabelNumberLineCount.Text = (RichTextBox5.Lines).Count
+            ToolStripStatusLabelNumberLineCount.Text = RichTextBox5.Lines.Count
             ToolStripStatusLabelNumberCharactersCount.Text = RichTextBox5.Text.Count
         End If
     End Sub
@@ -319,8 +318,8 @@ Public Class MainForm
         ' activation de menu Police/texte/ToolStripComboBox1 (police dec caractères)
         Dim myFont As String = ToolStripComboBox1.SelectedItem.ToString
         ' The size is taken from RichTextBox1 and converted to a whole number, so all five boxes
-        ' get RichTextBox1's size. For example, 12.0 gives "12" and then 12.
-        Dim myFontSize As Integer = RichTextBox1.Font.Size.ToString
+        ' get RichTextBox1's size.
+        Dim myFontSize As Integer = RichTextBox1.Font.Size
         ' The fonts below are built without a style, so RichTextBox1's style is put back after them.
         Dim myFontStyle As FontStyle = RichTextBox1.Font.Style
         ' Arial
@@ -426,7 +425,7 @@ Public Class MainForm
         Dim myFont As String = ToolStripComboBox1.SelectedItem.ToString
         ' As in the font handler, RichTextBox1's size, as a whole number, applies to all five
         ' boxes.
-        Dim myFontSize As Integer = RichTextBox1.Font.Size.ToString
+        Dim myFontSize As Integer = RichTextBox1.Font.Size
         ' Normal
         If ToolStripComboBox2.SelectedItem.ToString = "Normal" Then
             RichTextBox1.Font = New System.Drawing.Font(myFont, myFontSize, FontStyle.Regular)
